@@ -1043,5 +1043,982 @@ Partial Public Class admin_featureaccess_default_aspx
         Return __ctrl
     End Function
 
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control8() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "       <div>" & _
+                    ChrW(13) & ChrW(10) & "       ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadScriptManager1() As Global.Telerik.Web.UI.RadScriptManager
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadScriptManager
+
+        __ctrl = New Global.Telerik.Web.UI.RadScriptManager
+
+        Me.RadScriptManager1 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "RadScriptManager1"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control9() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "       ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadAjaxManager1() As Global.Telerik.Web.UI.RadAjaxManager
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadAjaxManager
+
+        __ctrl = New Global.Telerik.Web.UI.RadAjaxManager
+
+        Me.RadAjaxManager1 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "RadAjaxManager1"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control10() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "       ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control11() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "            <div>" & _
+                    ChrW(13) & ChrW(10) & "       <div>" & _
+                    ChrW(13) & ChrW(10) & "       ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage2() As System.Web.UI.WebControls.Image
+
+        Dim __ctrl As System.Web.UI.WebControls.Image
+
+        __ctrl = New System.Web.UI.WebControls.Image
+
+        Me.Image2 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Image2"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control12() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "       ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control13(ByVal __ctrl As Global.Telerik.Web.UI.RadTabCollection)
+
+        __ctrl.Add(Me.__BuildControl__control14())
+
+        __ctrl.Add(Me.__BuildControl__control15())
+
+        __ctrl.Add(Me.__BuildControl__control16())
+
+        __ctrl.Add(Me.__BuildControl__control17())
+
+        __ctrl.Add(Me.__BuildControl__control18())
+
+        __ctrl.Add(Me.__BuildControl__control19())
+
+        __ctrl.Add(Me.__BuildControl__control20())
+
+        __ctrl.Add(Me.__BuildControl__control21())
+
+        __ctrl.Add(Me.__BuildControl__control22())
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control14() As Global.Telerik.Web.UI.RadTab
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTab
+
+        __ctrl = New Global.Telerik.Web.UI.RadTab
+
+        __ctrl.Text = "API Key"
+        __ctrl.PageViewID = "APIKeyPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control15() As Global.Telerik.Web.UI.RadTab
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTab
+
+        __ctrl = New Global.Telerik.Web.UI.RadTab
+
+        __ctrl.Text = "Folder Options"
+        __ctrl.PageViewID = "FolderOptionsPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control16() As Global.Telerik.Web.UI.RadTab
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTab
+
+        __ctrl = New Global.Telerik.Web.UI.RadTab
+
+        __ctrl.Text = "Hosts"
+        __ctrl.PageViewID = "HostsPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control17() As Global.Telerik.Web.UI.RadTab
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTab
+
+        __ctrl = New Global.Telerik.Web.UI.RadTab
+
+        __ctrl.Text = "Menu Access"
+        __ctrl.PageViewID = "MenuAccessPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control18() As Global.Telerik.Web.UI.RadTab
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTab
+
+        __ctrl = New Global.Telerik.Web.UI.RadTab
+
+        __ctrl.Text = "Miscellaneous"
+        __ctrl.PageViewID = "MiscellaneousPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control19() As Global.Telerik.Web.UI.RadTab
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTab
+
+        __ctrl = New Global.Telerik.Web.UI.RadTab
+
+        __ctrl.Text = "Password List Options"
+        __ctrl.PageViewID = "PasswordListOptionsPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control20() As Global.Telerik.Web.UI.RadTab
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTab
+
+        __ctrl = New Global.Telerik.Web.UI.RadTab
+
+        __ctrl.Text = "Password Reset"
+        __ctrl.PageViewID = "PasswordResetPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control21() As Global.Telerik.Web.UI.RadTab
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTab
+
+        __ctrl = New Global.Telerik.Web.UI.RadTab
+
+        __ctrl.Text = "Remote Sessions"
+        __ctrl.PageViewID = "RemoteSessionsPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control22() As Global.Telerik.Web.UI.RadTab
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTab
+
+        __ctrl = New Global.Telerik.Web.UI.RadTab
+
+        __ctrl.Text = "Restricted Features"
+        __ctrl.PageViewID = "RadPageView1"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadTabStrip1() As Global.Telerik.Web.UI.RadTabStrip
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadTabStrip
+
+        __ctrl = New Global.Telerik.Web.UI.RadTabStrip
+
+        Me.RadTabStrip1 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "RadTabStrip1"
+        __ctrl.MultiPageID = "RadMultiPage1"
+        __ctrl.SelectedIndex = CType(0,Integer)
+
+        Me.__BuildControl__control13(__ctrl.Tabs)
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control23() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "       ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control24() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                <!-- Beginning of API Key Tab -->" & _
+                    ChrW(13) & ChrW(10) & "                ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlAPIKeyPage() As Global.Telerik.Web.UI.RadPageView
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadPageView
+
+        __ctrl = New Global.Telerik.Web.UI.RadPageView
+
+        Me.APIKeyPage = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "APIKeyPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlFolderOptionsPage() As Global.Telerik.Web.UI.RadPageView
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadPageView
+
+        __ctrl = New Global.Telerik.Web.UI.RadPageView
+
+        Me.FolderOptionsPage = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "FolderOptionsPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlHostsPage() As Global.Telerik.Web.UI.RadPageView
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadPageView
+
+        __ctrl = New Global.Telerik.Web.UI.RadPageView
+
+        Me.HostsPage = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "HostsPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordResetPage() As Global.Telerik.Web.UI.RadPageView
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadPageView
+
+        __ctrl = New Global.Telerik.Web.UI.RadPageView
+
+        Me.PasswordResetPage = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "PasswordResetPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRemoteSessionsPage() As Global.Telerik.Web.UI.RadPageView
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadPageView
+
+        __ctrl = New Global.Telerik.Web.UI.RadPageView
+
+        Me.RemoteSessionsPage = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "RemoteSessionsPage"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control31() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                <!-- End of API Key Tab -->" & _
+                    ChrW(13) & ChrW(10) & _
+                    ChrW(13) & ChrW(10) & "                <!-- Beginning of Folder Options Tab -->" & _
+                    ChrW(13) & ChrW(10) & "                ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control34() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                <!-- End of Folder Options Tab -->" & _
+                    ChrW(13) & ChrW(10) & _
+                    ChrW(13) & ChrW(10) & "                <!-- Beginning of Hosts Tab -->" & _
+                    ChrW(13) & ChrW(10) & "                ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control40() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                <!-- End of Hosts Tab -->" & _
+                    ChrW(13) & ChrW(10) & _
+                    ChrW(13) & ChrW(10) & "                <!-- Beginning of Menu Access Tab -->" & _
+                    ChrW(13) & ChrW(10) & "                ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control165() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                <!-- End of Password List Options Tab -->" & _
+                    ChrW(13) & ChrW(10) & _
+                    ChrW(13) & ChrW(10) & "                <!-- Beginning of Password Reset Tab -->" & _
+                    ChrW(13) & ChrW(10) & "                ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control168() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                <!-- End of Password Reset Tab -->" & _
+                    ChrW(13) & ChrW(10) & _
+                    ChrW(13) & ChrW(10) & "                <!-- Beginning of Remote Sessions Tab -->" & _
+                    ChrW(13) & ChrW(10) & "                ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control189() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                <!-- End of Remote Sessions Tab -->" & _
+                    ChrW(13) & ChrW(10) & _
+                    ChrW(13) & ChrW(10) & "                <!-- Beginning of Restricted Features Tab -->" & _
+                    ChrW(13) & ChrW(10) & "                ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control190() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                    <div style=""padding: 10px;"">" & _
+                    ChrW(13) & ChrW(10) & "                    <br />" & _
+                    ChrW(13) & ChrW(10) & "                        ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlFIPSAlert() As System.Web.UI.WebControls.Label
+
+        Dim __ctrl As System.Web.UI.WebControls.Label
+
+        __ctrl = New System.Web.UI.WebControls.Label
+
+        Me.FIPSAlert = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "FIPSAlert"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control192() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                        <fieldset style=""height: 100%;"">" & _
+                    ChrW(13) & ChrW(10) & "                            <legend class=""title"">Restricted Features</legend>" & _
+                    ChrW(13) & ChrW(10) & "                             <strong>Restricted Feature 1:</strong><br />" & _
+                    ChrW(13) & ChrW(10) & "                             <table style=""padding: 0px; border: 0px;"">" & _
+                    ChrW(13) & ChrW(10) & "                                 <tr>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                         ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control193(ByVal __ctrl As System.Web.UI.WebControls.ListItemCollection)
+
+        Dim listItem As System.Web.UI.WebControls.ListItem
+
+        listItem = Me.__BuildControl__control194()
+
+        __ctrl.Add(listItem)
+
+        listItem = Me.__BuildControl__control195()
+
+        __ctrl.Add(listItem)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control194() As System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As System.Web.UI.WebControls.ListItem
+
+        __ctrl = New System.Web.UI.WebControls.ListItem
+
+        __ctrl.Value = "True"
+        __ctrl.Text = "Yes"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control195() As System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As System.Web.UI.WebControls.ListItem
+
+        __ctrl = New System.Web.UI.WebControls.ListItem
+
+        __ctrl.Value = "False"
+        __ctrl.Text = "No"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlFeature1() As System.Web.UI.WebControls.RadioButtonList
+
+        Dim __ctrl As System.Web.UI.WebControls.RadioButtonList
+
+        __ctrl = New System.Web.UI.WebControls.RadioButtonList
+
+        Me.Feature1 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Feature1"
+        __ctrl.RepeatDirection = System.Web.UI.WebControls.RepeatDirection.Horizontal
+        __ctrl.Enabled = False
+
+        Me.__BuildControl__control193(__ctrl.Items)
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control196() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                     </td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                          ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRequestCodeButton1() As System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton
+
+        __ctrl = New System.Web.UI.WebControls.LinkButton
+
+        Me.RequestCodeButton1 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "RequestCodeButton1"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Generate Request Code"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control197() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                     </td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                         ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlCode1() As System.Web.UI.WebControls.TextBox
+
+        Dim __ctrl As System.Web.UI.WebControls.TextBox
+
+        __ctrl = New System.Web.UI.WebControls.TextBox
+
+        Me.Code1 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Code1"
+        __ctrl.Width = New System.Web.UI.WebControls.Unit(300, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.MaxLength = CType(300,Integer)
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control198() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                     </td>" & _
+                    ChrW(13) & ChrW(10) & "                                 </tr>" & _
+                    ChrW(13) & ChrW(10) & "                             </table>" & _
+                    ChrW(13) & ChrW(10) & "                             " & _
+                    ChrW(13) & ChrW(10) & "                             <br /><br />" & _
+                    ChrW(13) & ChrW(10) & "                             <strong>Restricted Feature 2:</strong><br />" & _
+                    ChrW(13) & ChrW(10) & "                             <table style=""padding: 0px; border: 0px;"">" & _
+                    ChrW(13) & ChrW(10) & "                                 <tr>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                         ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control199(ByVal __ctrl As System.Web.UI.WebControls.ListItemCollection)
+
+        Dim listItem As System.Web.UI.WebControls.ListItem
+
+        listItem = Me.__BuildControl__control200()
+
+        __ctrl.Add(listItem)
+
+        listItem = Me.__BuildControl__control201()
+
+        __ctrl.Add(listItem)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control200() As System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As System.Web.UI.WebControls.ListItem
+
+        __ctrl = New System.Web.UI.WebControls.ListItem
+
+        __ctrl.Value = "True"
+        __ctrl.Text = "Yes"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control201() As System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As System.Web.UI.WebControls.ListItem
+
+        __ctrl = New System.Web.UI.WebControls.ListItem
+
+        __ctrl.Value = "False"
+        __ctrl.Text = "No"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlFeature2() As System.Web.UI.WebControls.RadioButtonList
+
+        Dim __ctrl As System.Web.UI.WebControls.RadioButtonList
+
+        __ctrl = New System.Web.UI.WebControls.RadioButtonList
+
+        Me.Feature2 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Feature2"
+        __ctrl.RepeatDirection = System.Web.UI.WebControls.RepeatDirection.Horizontal
+        __ctrl.Enabled = False
+
+        Me.__BuildControl__control199(__ctrl.Items)
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control202() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                     </td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                          ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRequestCodeButton2() As System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton
+
+        __ctrl = New System.Web.UI.WebControls.LinkButton
+
+        Me.RequestCodeButton2 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "RequestCodeButton2"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Generate Request Code"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control203() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                     </td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                         ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlCode2() As System.Web.UI.WebControls.TextBox
+
+        Dim __ctrl As System.Web.UI.WebControls.TextBox
+
+        __ctrl = New System.Web.UI.WebControls.TextBox
+
+        Me.Code2 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Code2"
+        __ctrl.Width = New System.Web.UI.WebControls.Unit(300, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.MaxLength = CType(300,Integer)
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control204() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                     </td>" & _
+                    ChrW(13) & ChrW(10) & "                                 </tr>" & _
+                    ChrW(13) & ChrW(10) & "                             </table>" & _
+                    ChrW(13) & ChrW(10) & "                             " & _
+                    ChrW(13) & ChrW(10) & "                             <br /><br />" & _
+                    ChrW(13) & ChrW(10) & "                             <strong>Restricted Feature 3:</strong><br />" & _
+                    ChrW(13) & ChrW(10) & "                             <table style=""padding: 0px; border: 0px;"">" & _
+                    ChrW(13) & ChrW(10) & "                                 <tr>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                         ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control205(ByVal __ctrl As System.Web.UI.WebControls.ListItemCollection)
+
+        Dim listItem As System.Web.UI.WebControls.ListItem
+
+        listItem = Me.__BuildControl__control206()
+
+        __ctrl.Add(listItem)
+
+        listItem = Me.__BuildControl__control207()
+
+        __ctrl.Add(listItem)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control206() As System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As System.Web.UI.WebControls.ListItem
+
+        __ctrl = New System.Web.UI.WebControls.ListItem
+
+        __ctrl.Value = "True"
+        __ctrl.Text = "Yes"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control207() As System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As System.Web.UI.WebControls.ListItem
+
+        __ctrl = New System.Web.UI.WebControls.ListItem
+
+        __ctrl.Value = "False"
+        __ctrl.Text = "No"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlFeature3() As System.Web.UI.WebControls.RadioButtonList
+
+        Dim __ctrl As System.Web.UI.WebControls.RadioButtonList
+
+        __ctrl = New System.Web.UI.WebControls.RadioButtonList
+
+        Me.Feature3 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Feature3"
+        __ctrl.RepeatDirection = System.Web.UI.WebControls.RepeatDirection.Horizontal
+        __ctrl.Enabled = False
+
+        Me.__BuildControl__control205(__ctrl.Items)
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control208() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                     </td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                          ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRequestCodeButton3() As System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton
+
+        __ctrl = New System.Web.UI.WebControls.LinkButton
+
+        Me.RequestCodeButton3 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "RequestCodeButton3"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Generate Request Code"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control209() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                     </td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                         ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlCode3() As System.Web.UI.WebControls.TextBox
+
+        Dim __ctrl As System.Web.UI.WebControls.TextBox
+
+        __ctrl = New System.Web.UI.WebControls.TextBox
+
+        Me.Code3 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Code3"
+        __ctrl.Width = New System.Web.UI.WebControls.Unit(300, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.MaxLength = CType(300,Integer)
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control210() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                     </td>" & _
+                    ChrW(13) & ChrW(10) & "                                 </tr>" & _
+                    ChrW(13) & ChrW(10) & "                             </table>" & _
+                    ChrW(13) & ChrW(10) & "                             " & _
+                    ChrW(13) & ChrW(10) & "                             <br /><br />" & _
+                    ChrW(13) & ChrW(10) & "                             <strong>Restricted Feature 4:</strong><br />" & _
+                    ChrW(13) & ChrW(10) & "                             <table style=""padding: 0px; border: 0px;"">" & _
+                    ChrW(13) & ChrW(10) & "                                 <tr>" & _
+                    ChrW(13) & ChrW(10) & "                                     <td style=""vertical-align: middle;"">" & _
+                    ChrW(13) & ChrW(10) & "                                         ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control212() As System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As System.Web.UI.WebControls.ListItem
+
+        __ctrl = New System.Web.UI.WebControls.ListItem
+
+        __ctrl.Value = "True"
+        __ctrl.Text = "Yes"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control213() As System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As System.Web.UI.WebControls.ListItem
+
+        __ctrl = New System.Web.UI.WebControls.ListItem
+
+        __ctrl.Value = "False"
+        __ctrl.Text = "No"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControlTree(ByVal __ctrl As admin_featureaccess_default_aspx)
+
+        Dim parser As System.Web.UI.IParserAccessor
+
+        parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl("<!DOCTYPE html>" & ChrW(13) & ChrW(10) & "<html>" & ChrW(13) & ChrW(10) & "<head><title>Feature Access</title></head>" & ChrW(13) & ChrW(10) & "<body>" & ChrW(13) & ChrW(10) & "    "))
+
+        Dim __control1 As System.Web.UI.HtmlControls.HtmlForm
+
+        __control1 = Me.__BuildControlform1()
+
+        parser.AddParsedSubObject(__control1)
+
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "</body>" & ChrW(13) & ChrW(10) & "</html>" & ChrW(13) & ChrW(10)))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub FrameworkInitialize()
+
+        MyBase.FrameworkInitialize()
+
+        Me.__BuildControlTree(Me)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Public Sub New()
+
+        MyBase.New()
+
+        Me.AppRelativeVirtualPath = "~/admin/featureaccess/default.aspx"
+    End Sub
+
+    '''<summary>
+    '''Hands a control's source position to Page Inspector when it is loaded; it never is here.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __PageInspector_SetTraceData(ByVal traceData As Object())
+    End Sub
+
 End Class
 End Namespace

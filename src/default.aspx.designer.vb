@@ -987,5 +987,1818 @@ Partial Public Class admin_featureaccess_default_aspx
         Return __ctrl
     End Function
 
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control41() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <div" & Global.Microsoft.VisualBasic.ChrW(32) & "style=""padding:" & Global.Microsoft.VisualBasic.ChrW(32) & "10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <br" & Global.Microsoft.VisualBasic.ChrW(32) & "/>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <strong>Disable" & Global.Microsoft.VisualBasic.ChrW(32) & "menus" & Global.Microsoft.VisualBasic.ChrW(32) & "with" & Global.Microsoft.VisualBasic.ChrW(32) & "no" & Global.Microsoft.VisualBasic.ChrW(32) & "access:</strong><br" & Global.Microsoft.VisualBasic.ChrW(32) & "/>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Sub __BuildControl__control42(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
+
+        Dim __listItem As Global.System.Web.UI.WebControls.ListItem
+        __listItem = Me.__BuildControl__control43
+        __ctrl.Add(__listItem)
+        __listItem = Me.__BuildControl__control44
+        __ctrl.Add(__listItem)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control43() As Global.System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem
+        __ctrl.Value = "True"
+        __ctrl.Text = "Yes"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control44() As Global.System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem
+        __ctrl.Value = "False"
+        __ctrl.Text = "No"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlDisableMenusWithNoAccess() As Global.System.Web.UI.WebControls.RadioButtonList
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList
+        __ctrl = New Global.System.Web.UI.WebControls.RadioButtonList
+
+        Me.DisableMenusWithNoAccess = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "DisableMenusWithNoAccess"
+        __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
+        __ctrl.AutoPostBack = True
+        Me.__BuildControl__control42(__ctrl.Items)
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control45() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <br" & Global.Microsoft.VisualBasic.ChrW(32) & "/><br" & Global.Microsoft.VisualBasic.ChrW(32) & "/>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control46() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage38() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image38 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image38"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage32() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image32 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image32"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control47() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage5() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image5 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image5"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control48() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "1</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton1() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton1 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton1"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control50() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage6() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image6 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image6"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control51() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "2</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton2() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton2 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton2"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control53() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage7() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image7 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image7"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control54() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "3</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton3() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton3 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton3"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control56() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage1() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image1 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image1"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control57() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "4</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton4() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton4 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton4"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control59() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage9() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image9 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image9"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control60() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "5</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton5() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton5 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton5"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control62() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage10() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image10 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image10"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control63() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "6</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton6() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton6 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton6"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control65() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage11() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image11 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image11"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control66() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "7</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton7() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton7 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton7"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control68() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage12() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image12 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image12"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control69() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "8</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton8() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton8 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton8"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control71() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage13() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image13 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image13"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control72() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "9</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton9() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton9 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton9"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control74() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage33() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image33 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image33"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control75() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "26</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton26() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton26 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton26"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control77() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage21() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image21 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image21"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control78() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "14</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton14() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton14 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton14"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control80() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage3() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image3 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image3"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control81() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "10</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton10() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton10 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton10"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control83() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage18() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image18 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image18"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control84() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "22</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton22() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton22 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton22"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control86() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage17() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image17 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image17"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control87() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "12</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton12() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton12 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton12"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control89() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage35() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image35 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image35"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control90() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "27</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton27() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton27 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton27"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control92() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage23() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image23 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image23"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control93() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "16</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton16() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton16 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton16"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control95() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage24() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image24 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image24"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control96() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "17</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton17() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton17 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton17"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control98() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage25() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image25 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image25"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control99() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "18</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton18() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton18 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton18"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control101() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage36() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image36 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image36"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control102() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "28</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton28() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton28 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton28"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control104() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage4() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image4 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image4"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control105() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "15</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton15() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton15 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton15"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control107() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage26() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image26 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image26"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control108() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "30</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton30() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton30 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton30"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control110() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage19() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image19 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image19"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control111() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "23</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton23() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton23 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton23"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control113() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage37() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image37 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image37"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control114() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "29</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton29() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton29 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton29"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control116() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage39() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image39 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image39"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control117() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "36</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton36() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton36 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton36"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control119() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage28() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image28 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image28"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control120() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "32</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton32() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton32 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton32"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control122() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage29() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image29 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image29"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control123() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "33</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton33() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton33 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton33"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control125() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage30() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image30 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image30"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control126() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "34</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton34() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton34 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton34"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control128() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage14() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image14 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image14"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control129() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "13</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton13() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton13 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton13"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control131() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage15() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image15 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image15"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control132() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "11</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton11() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton11 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton11"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control134() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage16() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image16 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image16"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control135() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "19</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton19() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton19 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton19"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control137() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage27() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image27 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image27"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control138() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "31</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton31() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton31 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton31"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control140() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage20() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image20 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image20"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control141() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "20</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton20() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton20 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton20"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control143() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <tr><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlImage31() As Global.System.Web.UI.WebControls.Image
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+        __ctrl = New Global.System.Web.UI.WebControls.Image
+
+        Me.Image31 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Image31"
+        __ctrl.ImageUrl = "~/images/blank.gif"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control144() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td><td>Menu" & Global.Microsoft.VisualBasic.ChrW(32) & "35</td><td>")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlLinkButton35() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton35 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LinkButton35"
+        __ctrl.CssClass = "stLink2"
+        __ctrl.Text = "Set Permissions"
+        __ctrl.CausesValidation = False
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control146() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & "</td></tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Sub __BuildControl__control156(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
+
+        Dim __listItem As Global.System.Web.UI.WebControls.ListItem
+        __listItem = Me.__BuildControl__control157
+        __ctrl.Add(__listItem)
+        __listItem = Me.__BuildControl__control158
+        __ctrl.Add(__listItem)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control158() As Global.System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem
+        __ctrl.Value = "False"
+        __ctrl.Text = "No"
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlAllowDisableWizard() As Global.System.Web.UI.WebControls.RadioButtonList
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList
+        __ctrl = New Global.System.Web.UI.WebControls.RadioButtonList
+
+        Me.AllowDisableWizard = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "AllowDisableWizard"
+        __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
+        __ctrl.AutoPostBack = True
+        Me.__BuildControl__control156(__ctrl.Items)
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control159() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br" & Global.Microsoft.VisualBasic.ChrW(32) & "/><br" & Global.Microsoft.VisualBasic.ChrW(32) & "/>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                ")
+
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlPasswordListOptionsPage() As Global.Telerik.Web.UI.RadPageView
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadPageView
+        __ctrl = New Global.Telerik.Web.UI.RadPageView
+
+        Me.PasswordListOptionsPage = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "PasswordListOptionsPage"
+
+        Dim __ctrl1 As System.Web.UI.LiteralControl
+        __ctrl1 = Me.__BuildControl__control151
+
+        Dim __parser As System.Web.UI.IParserAccessor
+        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+
+        __parser.AddParsedSubObject(__ctrl1)
+
+        Dim __ctrl2 As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl2 = Me.__BuildControlCreateSharedPasswordListsInPasswordsHomeButton
+
+        __parser.AddParsedSubObject(__ctrl2)
+
+        Dim __ctrl3 As System.Web.UI.LiteralControl
+        __ctrl3 = Me.__BuildControl__control152
+
+        __parser.AddParsedSubObject(__ctrl3)
+
+        Dim __ctrl4 As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl4 = Me.__BuildControlCreatePrivatePasswordListsInPasswordsHomeButton
+
+        __parser.AddParsedSubObject(__ctrl4)
+
+        Dim __ctrl5 As System.Web.UI.LiteralControl
+        __ctrl5 = Me.__BuildControl__control153
+
+        __parser.AddParsedSubObject(__ctrl5)
+
+        Dim __ctrl6 As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl6 = Me.__BuildControlDragNDropButton
+
+        __parser.AddParsedSubObject(__ctrl6)
+
+        Dim __ctrl7 As System.Web.UI.LiteralControl
+        __ctrl7 = Me.__BuildControl__control154
+
+        __parser.AddParsedSubObject(__ctrl7)
+
+        Dim __ctrl8 As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl8 = Me.__BuildControlWizardButton
+
+        __parser.AddParsedSubObject(__ctrl8)
+
+        Dim __ctrl9 As System.Web.UI.LiteralControl
+        __ctrl9 = Me.__BuildControl__control155
+
+        __parser.AddParsedSubObject(__ctrl9)
+
+        Dim __ctrl10 As Global.System.Web.UI.WebControls.RadioButtonList
+        __ctrl10 = Me.__BuildControlAllowDisableWizard
+
+        __parser.AddParsedSubObject(__ctrl10)
+
+        Dim __ctrl11 As System.Web.UI.LiteralControl
+        __ctrl11 = Me.__BuildControl__control159
+
+        __parser.AddParsedSubObject(__ctrl11)
+
+        Return __ctrl
+    End Function
+
 End Class
 End Namespace
