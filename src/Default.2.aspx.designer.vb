@@ -2005,6 +2005,12 @@ Partial Public Class admin_featureaccess_default_aspx
         Me.__BuildControlTree(Me)
     End Sub
 
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Sub New()
 

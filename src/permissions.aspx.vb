@@ -27,6 +27,12 @@ Public Class admin_featureaccess_Permissions
         End Get
     End Property
 
+    Protected Overrides ReadOnly Property SupportAutoEvents As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
     Protected Overrides Sub FrameworkInitialize()
         MyBase.FrameworkInitialize()
         Dim form As New HtmlControls.HtmlForm With {.ID = "form1"}
