@@ -1,6 +1,6 @@
 #!/bin/bash
 # Builds the Feature Access page, lays out the site and serves it with Mono's FastCGI server behind nginx
-# on 127.0.0.1:PORT (first argument, else $PORT, else 8080). "./start.sh stop" stops both.
+# on 127.0.0.1:PORT (first argument, else $PORT, else 8080), App_Data and bin kept from view. "./start.sh stop" stops both.
 set -e
 cd "$(dirname "$0")"
 RUN=$PWD/.run
@@ -26,6 +26,7 @@ http {
     server {
         listen 127.0.0.1:$PORT;
         root $PWD/site;
+        location ~* ^/(App_Data|bin)/ { return 404; }
         location / {
             include /etc/nginx/fastcgi_params;
             fastcgi_param PATH_INFO "";

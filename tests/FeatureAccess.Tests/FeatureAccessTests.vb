@@ -44,6 +44,9 @@ Public Class FeatureAccessTests
         Assert.Equal("alice" & vbCrLf & "bob", New PageClient().Open("permissions.aspx?feature=LinkButton5&tab=3").Value("Users"))
         Assert.Equal("carol", New PageClient().Open("permissions.aspx?feature=WizardButton&tab=5").Value("Users"))
         Assert.Equal("", New PageClient().Open("permissions.aspx?feature=DragNDropButton&tab=5").Value("Users"))
+        For Each kept In {"App_Data/FeatureAccess.xml", "bin/App.dll"}
+            Assert.Equal(HttpStatusCode.NotFound, New HttpClient().GetAsync(PageClient.Root & "../../" & kept).Result.StatusCode)
+        Next
     End Sub
 
     <Fact>
