@@ -480,233 +480,233 @@ Partial Public Class admin_featureaccess_default_aspx
 
         parser.AddParsedSubObject(__control1)
 
-        Dim __control6 As System.Web.UI.WebControls.Label
+        Dim __control2 As System.Web.UI.WebControls.Label
 
-        __control6 = Me.__BuildControlFIPSAlert()
+        __control2 = Me.__BuildControlFIPSAlert()
+
+        parser.AddParsedSubObject(__control2)
+
+        Dim __control3 As System.Web.UI.LiteralControl
+
+        __control3 = Me.__BuildControl__control192()
+
+        parser.AddParsedSubObject(__control3)
+
+        Dim __control4 As System.Web.UI.WebControls.RadioButtonList
+
+        __control4 = Me.__BuildControlFeature1()
+
+        parser.AddParsedSubObject(__control4)
+
+        Dim __control5 As System.Web.UI.LiteralControl
+
+        __control5 = Me.__BuildControl__control196()
+
+        parser.AddParsedSubObject(__control5)
+
+        Dim __control6 As System.Web.UI.WebControls.LinkButton
+
+        __control6 = Me.__BuildControlRequestCodeButton1()
 
         parser.AddParsedSubObject(__control6)
 
         Dim __control7 As System.Web.UI.LiteralControl
 
-        __control7 = Me.__BuildControl__control192()
+        __control7 = Me.__BuildControl__control197()
 
         parser.AddParsedSubObject(__control7)
 
-        Dim __control8 As System.Web.UI.WebControls.RadioButtonList
+        Dim __control8 As System.Web.UI.WebControls.TextBox
 
-        __control8 = Me.__BuildControlFeature1()
+        __control8 = Me.__BuildControlCode1()
 
         parser.AddParsedSubObject(__control8)
 
         Dim __control9 As System.Web.UI.LiteralControl
 
-        __control9 = Me.__BuildControl__control196()
+        __control9 = Me.__BuildControl__control198()
 
         parser.AddParsedSubObject(__control9)
 
-        Dim __control10 As System.Web.UI.WebControls.LinkButton
+        Dim __control10 As System.Web.UI.WebControls.RadioButtonList
 
-        __control10 = Me.__BuildControlRequestCodeButton1()
+        __control10 = Me.__BuildControlFeature2()
 
         parser.AddParsedSubObject(__control10)
 
         Dim __control11 As System.Web.UI.LiteralControl
 
-        __control11 = Me.__BuildControl__control197()
+        __control11 = Me.__BuildControl__control202()
 
         parser.AddParsedSubObject(__control11)
 
-        Dim __control12 As System.Web.UI.WebControls.TextBox
+        Dim __control12 As System.Web.UI.WebControls.LinkButton
 
-        __control12 = Me.__BuildControlCode1()
+        __control12 = Me.__BuildControlRequestCodeButton2()
 
         parser.AddParsedSubObject(__control12)
 
         Dim __control13 As System.Web.UI.LiteralControl
 
-        __control13 = Me.__BuildControl__control198()
+        __control13 = Me.__BuildControl__control203()
 
         parser.AddParsedSubObject(__control13)
 
-        Dim __control14 As System.Web.UI.WebControls.RadioButtonList
+        Dim __control14 As System.Web.UI.WebControls.TextBox
 
-        __control14 = Me.__BuildControlFeature2()
+        __control14 = Me.__BuildControlCode2()
 
         parser.AddParsedSubObject(__control14)
 
         Dim __control15 As System.Web.UI.LiteralControl
 
-        __control15 = Me.__BuildControl__control202()
+        __control15 = Me.__BuildControl__control204()
 
         parser.AddParsedSubObject(__control15)
 
-        Dim __control16 As System.Web.UI.WebControls.LinkButton
+        Dim __control16 As System.Web.UI.WebControls.RadioButtonList
 
-        __control16 = Me.__BuildControlRequestCodeButton2()
+        __control16 = Me.__BuildControlFeature3()
 
         parser.AddParsedSubObject(__control16)
 
         Dim __control17 As System.Web.UI.LiteralControl
 
-        __control17 = Me.__BuildControl__control203()
+        __control17 = Me.__BuildControl__control208()
 
         parser.AddParsedSubObject(__control17)
 
-        Dim __control18 As System.Web.UI.WebControls.TextBox
+        Dim __control18 As System.Web.UI.WebControls.LinkButton
 
-        __control18 = Me.__BuildControlCode2()
+        __control18 = Me.__BuildControlRequestCodeButton3()
 
         parser.AddParsedSubObject(__control18)
 
         Dim __control19 As System.Web.UI.LiteralControl
 
-        __control19 = Me.__BuildControl__control204()
+        __control19 = Me.__BuildControl__control209()
 
         parser.AddParsedSubObject(__control19)
 
-        Dim __control20 As System.Web.UI.WebControls.RadioButtonList
+        Dim __control20 As System.Web.UI.WebControls.TextBox
 
-        __control20 = Me.__BuildControlFeature3()
+        __control20 = Me.__BuildControlCode3()
 
         parser.AddParsedSubObject(__control20)
 
         Dim __control21 As System.Web.UI.LiteralControl
 
-        __control21 = Me.__BuildControl__control208()
+        __control21 = Me.__BuildControl__control210()
 
         parser.AddParsedSubObject(__control21)
 
-        Dim __control22 As System.Web.UI.WebControls.LinkButton
+        Dim __control22 As System.Web.UI.WebControls.RadioButtonList
 
-        __control22 = Me.__BuildControlRequestCodeButton3()
+        __control22 = Me.__BuildControlFeature4()
 
         parser.AddParsedSubObject(__control22)
 
         Dim __control23 As System.Web.UI.LiteralControl
 
-        __control23 = Me.__BuildControl__control209()
+        __control23 = Me.__BuildControl__control214()
 
         parser.AddParsedSubObject(__control23)
 
-        Dim __control24 As System.Web.UI.WebControls.TextBox
+        Dim __control24 As System.Web.UI.WebControls.LinkButton
 
-        __control24 = Me.__BuildControlCode3()
+        __control24 = Me.__BuildControlRequestCodeButton4()
 
         parser.AddParsedSubObject(__control24)
 
         Dim __control25 As System.Web.UI.LiteralControl
 
-        __control25 = Me.__BuildControl__control210()
+        __control25 = Me.__BuildControl__control215()
 
         parser.AddParsedSubObject(__control25)
 
-        Dim __control26 As System.Web.UI.WebControls.RadioButtonList
+        Dim __control26 As System.Web.UI.WebControls.TextBox
 
-        __control26 = Me.__BuildControlFeature4()
+        __control26 = Me.__BuildControlCode4()
 
         parser.AddParsedSubObject(__control26)
 
         Dim __control27 As System.Web.UI.LiteralControl
 
-        __control27 = Me.__BuildControl__control214()
+        __control27 = Me.__BuildControl__control216()
 
         parser.AddParsedSubObject(__control27)
 
-        Dim __control28 As System.Web.UI.WebControls.LinkButton
+        Dim __control28 As System.Web.UI.WebControls.RadioButtonList
 
-        __control28 = Me.__BuildControlRequestCodeButton4()
+        __control28 = Me.__BuildControlFeature5()
 
         parser.AddParsedSubObject(__control28)
 
         Dim __control29 As System.Web.UI.LiteralControl
 
-        __control29 = Me.__BuildControl__control215()
+        __control29 = Me.__BuildControl__control220()
 
         parser.AddParsedSubObject(__control29)
 
-        Dim __control30 As System.Web.UI.WebControls.TextBox
+        Dim __control30 As System.Web.UI.WebControls.LinkButton
 
-        __control30 = Me.__BuildControlCode4()
+        __control30 = Me.__BuildControlRequestCodeButton5()
 
         parser.AddParsedSubObject(__control30)
 
         Dim __control31 As System.Web.UI.LiteralControl
 
-        __control31 = Me.__BuildControl__control216()
+        __control31 = Me.__BuildControl__control221()
 
         parser.AddParsedSubObject(__control31)
 
-        Dim __control32 As System.Web.UI.WebControls.RadioButtonList
+        Dim __control32 As System.Web.UI.WebControls.TextBox
 
-        __control32 = Me.__BuildControlFeature5()
+        __control32 = Me.__BuildControlCode5()
 
         parser.AddParsedSubObject(__control32)
 
         Dim __control33 As System.Web.UI.LiteralControl
 
-        __control33 = Me.__BuildControl__control220()
+        __control33 = Me.__BuildControl__control222()
 
         parser.AddParsedSubObject(__control33)
 
         Dim __control34 As System.Web.UI.WebControls.LinkButton
 
-        __control34 = Me.__BuildControlRequestCodeButton5()
+        __control34 = Me.__BuildControlClearButton()
 
         parser.AddParsedSubObject(__control34)
 
         Dim __control35 As System.Web.UI.LiteralControl
 
-        __control35 = Me.__BuildControl__control221()
+        __control35 = Me.__BuildControl__control223()
 
         parser.AddParsedSubObject(__control35)
 
         Dim __control36 As System.Web.UI.WebControls.TextBox
 
-        __control36 = Me.__BuildControlCode5()
+        __control36 = Me.__BuildControlUnlockCode()
 
         parser.AddParsedSubObject(__control36)
 
         Dim __control37 As System.Web.UI.LiteralControl
 
-        __control37 = Me.__BuildControl__control222()
+        __control37 = Me.__BuildControl__control224()
 
         parser.AddParsedSubObject(__control37)
 
         Dim __control38 As System.Web.UI.WebControls.LinkButton
 
-        __control38 = Me.__BuildControlClearButton()
+        __control38 = Me.__BuildControlUnlockButton()
 
         parser.AddParsedSubObject(__control38)
 
         Dim __control39 As System.Web.UI.LiteralControl
 
-        __control39 = Me.__BuildControl__control223()
+        __control39 = Me.__BuildControl__control225()
 
         parser.AddParsedSubObject(__control39)
-
-        Dim __control40 As System.Web.UI.WebControls.TextBox
-
-        __control40 = Me.__BuildControlUnlockCode()
-
-        parser.AddParsedSubObject(__control40)
-
-        Dim __control41 As System.Web.UI.LiteralControl
-
-        __control41 = Me.__BuildControl__control224()
-
-        parser.AddParsedSubObject(__control41)
-
-        Dim __control42 As System.Web.UI.WebControls.LinkButton
-
-        __control42 = Me.__BuildControlUnlockButton()
-
-        parser.AddParsedSubObject(__control42)
-
-        Dim __control43 As System.Web.UI.LiteralControl
-
-        __control43 = Me.__BuildControl__control225()
-
-        parser.AddParsedSubObject(__control43)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50859, 10572, False})
 
@@ -759,59 +759,59 @@ Partial Public Class admin_featureaccess_default_aspx
 
         parser.AddParsedSubObject(__control1)
 
-        Dim __control3 As Global.Telerik.Web.UI.RadPageView
+        Dim __control2 As Global.Telerik.Web.UI.RadPageView
 
-        __control3 = Me.__BuildControlAPIKeyPage()
+        __control2 = Me.__BuildControlAPIKeyPage()
+
+        parser.AddParsedSubObject(__control2)
+
+        Dim __control3 As System.Web.UI.LiteralControl
+
+        __control3 = Me.__BuildControl__control31()
 
         parser.AddParsedSubObject(__control3)
 
-        Dim __control4 As System.Web.UI.LiteralControl
+        Dim __control4 As Global.Telerik.Web.UI.RadPageView
 
-        __control4 = Me.__BuildControl__control31()
+        __control4 = Me.__BuildControlFolderOptionsPage()
 
         parser.AddParsedSubObject(__control4)
 
-        Dim __control5 As Global.Telerik.Web.UI.RadPageView
+        Dim __control5 As System.Web.UI.LiteralControl
 
-        __control5 = Me.__BuildControlFolderOptionsPage()
+        __control5 = Me.__BuildControl__control34()
 
         parser.AddParsedSubObject(__control5)
 
-        Dim __control6 As System.Web.UI.LiteralControl
+        Dim __control6 As Global.Telerik.Web.UI.RadPageView
 
-        __control6 = Me.__BuildControl__control34()
+        __control6 = Me.__BuildControlHostsPage()
 
         parser.AddParsedSubObject(__control6)
 
-        Dim __control7 As Global.Telerik.Web.UI.RadPageView
+        Dim __control7 As System.Web.UI.LiteralControl
 
-        __control7 = Me.__BuildControlHostsPage()
+        __control7 = Me.__BuildControl__control40()
 
         parser.AddParsedSubObject(__control7)
 
-        Dim __control8 As System.Web.UI.LiteralControl
+        Dim __control8 As Global.Telerik.Web.UI.RadPageView
 
-        __control8 = Me.__BuildControl__control40()
+        __control8 = Me.__BuildControlMenuAccessPage()
 
         parser.AddParsedSubObject(__control8)
 
-        Dim __control9 As Global.Telerik.Web.UI.RadPageView
+        Dim __control9 As System.Web.UI.LiteralControl
 
-        __control9 = Me.__BuildControlMenuAccessPage()
+        __control9 = Me.__BuildControl__control147()
 
         parser.AddParsedSubObject(__control9)
 
-        Dim __control10 As System.Web.UI.LiteralControl
+        Dim __control10 As Global.Telerik.Web.UI.RadPageView
 
-        __control10 = Me.__BuildControl__control147()
+        __control10 = Me.__BuildControlMiscellaneousPage()
 
         parser.AddParsedSubObject(__control10)
-
-        Dim __control2 As Global.Telerik.Web.UI.RadPageView
-
-        __control2 = Me.__BuildControlMiscellaneousPage()
-
-        parser.AddParsedSubObject(__control2)
 
         Dim __control11 As System.Web.UI.LiteralControl
 

@@ -801,15 +801,15 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        Dim __ctrl18 As Global.System.Web.UI.WebControls.LinkButton
-        __ctrl18 = Me.__BuildControlLinkButton21
+        Dim __ctrl2 As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl2 = Me.__BuildControlLinkButton21
 
-        __parser.AddParsedSubObject(__ctrl18)
+        __parser.AddParsedSubObject(__ctrl2)
 
-        Dim __ctrl19 As System.Web.UI.LiteralControl
-        __ctrl19 = Me.__BuildControl__control149
+        Dim __ctrl3 As System.Web.UI.LiteralControl
+        __ctrl3 = Me.__BuildControl__control149
 
-        __parser.AddParsedSubObject(__ctrl19)
+        __parser.AddParsedSubObject(__ctrl3)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 36925, 988, False})
         Return __ctrl
